@@ -1,0 +1,55 @@
+Partial Class frmPlugin
+    Inherits DaikaHyoCalcPlugin.FormEx
+
+    Friend WithEvents btnUpDoshitsu As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents UcPanelAutoFit1 As DaikaHyoCalcPlugin.ucPanelAutoFit
+    Friend WithEvents btnDeleteDoshitsu As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents btnAddDoshitsu As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents numTm As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents grdDoshitsuTm As DaikaHyoCalcPlugin.ucGridEx
+    Friend WithEvents UcGroupBox14 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbBackhoe As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox18 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbFullAutomaticMortarPlant As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox2 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbTobikou As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox21 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbChurningRod As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox20 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbChurningHead As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox19 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbChurningScrew As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox6 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents numQ As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents UcGroupBox22 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents numTk As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents numNs As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents UcGroupBox17 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents numTi As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DstDoshitsu1 As ContinuationUndergroundWallPillarSequence.dstDoshitsu
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents cmbTi As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents UcGroupBox23 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents UcGroupBox12 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents numN2 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents numN1 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents numN As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents UcGroupBox24 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbCoreMaterial As DaikaHyoCalcPlugin.ucComboBox
+End Class
