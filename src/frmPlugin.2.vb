@@ -81,7 +81,9 @@ Partial Public Class frmPlugin
             End Select
         Next
 
-        ' These run after the loop so they see the restored inputs and soil rows.
+        ' These run after the loop so they see the restored inputs and soil rows. Ts is derived here
+        ' too, since an ns of 0 raises no ValueChanged.
+        numNs_ValueChanged(numNs, EventArgs.Empty)
         CalcTi()
         CalcL()
         CalcTm()

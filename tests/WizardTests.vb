@@ -233,7 +233,7 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub A_zero_Td_writes_zero_labour_rather_than_leaving_the_old_quantity()
+    Public Sub With_nothing_entered_Td_is_the_Ts_of_ns_0_and_the_labour_of_it_replaces_the_old_quantity()
         Dim WkForm As frmPlugin = Open()
         ChooseRoles(WkForm)
         For Each WkRow As Data.DataRow In WkForm.SekoLineItemEditTable.Rows
@@ -242,10 +242,9 @@ Public Class WizardTests
 
         GoToStep(WkForm, 5)
 
-        Assert.Equal(0D, WkForm.numTd.Value)
-        For WkID As Integer = 1 To 4
-            Assert.Equal(0D, Quantity(WkForm, WkID))
-        Next
+        Assert.Equal(0.87D, WkForm.numTs.Value)
+        Assert.Equal(0.87D, WkForm.numTd.Value)
+        Assert.Equal({8.7D, 17.4D, 8.7D, 8.7D}, {Quantity(WkForm, 1), Quantity(WkForm, 2), Quantity(WkForm, 3), Quantity(WkForm, 4)})
     End Sub
 
     <Fact>
