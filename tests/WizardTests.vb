@@ -202,17 +202,19 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub Up_at_the_top_and_Down_at_the_bottom_move_nothing()
-        Dim WkForm As frmPlugin = Open(savedLayers:="1,11,5" & vbCrLf & "2,22,3" & vbCrLf)
+    Public Sub Down_moves_the_first_row_current_unclicked_and_stays_with_it_and_Up_at_the_top_and_Down_at_the_bottom_move_nothing()
+        Dim WkForm As frmPlugin = Open()
         GoToStep(WkForm, 4)
+        AddLayer(WkForm, 11, "5")
+        AddLayer(WkForm, 22, "3")
 
+        WkForm.btnDownDoshitsu.PerformClick()
+        WkForm.btnDownDoshitsu.PerformClick()
         SelectRow(WkForm.grdDoshitsuTm, 0)
         WkForm.btnUpDoshitsu.PerformClick()
-        SelectRow(WkForm.grdDoshitsuTm, 1)
-        WkForm.btnDownDoshitsu.PerformClick()
 
         Assert.Equal({1, 2}, {Cell(WkForm.grdDoshitsuTm, 0, "sortId"), Cell(WkForm.grdDoshitsuTm, 1, "sortId")})
-        Assert.Equal({11.0, 22.0}, {Cell(WkForm.grdDoshitsuTm, 0, "Doshitsu"), Cell(WkForm.grdDoshitsuTm, 1, "Doshitsu")})
+        Assert.Equal({22.0, 11.0}, {Cell(WkForm.grdDoshitsuTm, 0, "Doshitsu"), Cell(WkForm.grdDoshitsuTm, 1, "Doshitsu")})
     End Sub
 
     <Fact>

@@ -220,6 +220,7 @@ Namespace GridEX
             End If
             WkPosition = WkRows.FindIndex(Function(r) r.DataRow Is WkCurrent)
             If WkPosition < 0 AndAlso WkRows.Count > 0 Then WkPosition = 0
+            If WkPosition >= 0 Then WkCurrent = WkRows(WkPosition).DataRow
             WkLoading = True
             Try
                 WkGrid.Rows.Clear()
