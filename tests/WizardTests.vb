@@ -123,6 +123,9 @@ Public Class WizardTests
         Assert.Equal(6.48D, WkForm.numTd.Value)
         Assert.Equal(2.56D, WkForm.numTk.Value)
         Assert.Equal(3.76D, WkForm.numQ.Value)
+
+        WkForm.numNs.Text = ""
+        Assert.Equal(0.87D, WkForm.numTs.Value)
     End Sub
 
     <Fact>

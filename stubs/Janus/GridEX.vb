@@ -267,7 +267,7 @@ End Namespace
 
 Namespace GridEX.EditControls
 
-    ''' <summary>A text box holding a Decimal Value; ValueChanged follows every change, typed or set by code.</summary>
+    ''' <summary>A text box holding a Decimal Value, 0 when emptied; ValueChanged follows every change, typed or set by code.</summary>
     Public Class NumericEditBox
         Inherits TextBox
 
@@ -301,7 +301,7 @@ Namespace GridEX.EditControls
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
             Dim WkTyped As Decimal
-            If WkSyncing OrElse Not Decimal.TryParse(Text, WkTyped) Then Exit Sub
+            If WkSyncing OrElse Not (Text = "" OrElse Decimal.TryParse(Text, WkTyped)) Then Exit Sub
             WkSyncing = True
             Try
                 Value = WkTyped
