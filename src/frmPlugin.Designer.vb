@@ -104,7 +104,7 @@ Partial Class frmPlugin
         Me.Label22 = New System.Windows.Forms.Label
         Me.numTs = New DaikaHyoCalcPlugin.ucNumericEditBox
         Me.Label24 = New System.Windows.Forms.Label
-        Me.tabShowGeid = New Janus.Windows.UI.Tab.UITabPage
+        Me.tabShowGrid = New Janus.Windows.UI.Tab.UITabPage
         Me.UcGroupBox16 = New DaikaHyoCalcPlugin.ucGroupBox
         Me.grdSekoLineItem = New DaikaHyoCalcPlugin.ucGridEx
         Me.UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage
@@ -184,7 +184,7 @@ Partial Class frmPlugin
         Me.UcGroupBox15.SuspendLayout()
         CType(Me.UcGroupBox4, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcGroupBox4.SuspendLayout()
-        Me.tabShowGeid.SuspendLayout()
+        Me.tabShowGrid.SuspendLayout()
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcGroupBox16.SuspendLayout()
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -227,7 +227,7 @@ Partial Class frmPlugin
         Me.tabStep.Office2007ColorScheme = Janus.Windows.UI.Office2007ColorScheme.Black
         Me.tabStep.Size = New System.Drawing.Size(606, 589)
         Me.tabStep.TabIndex = 0
-        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGeid, Me.UiTabPage2})
+        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGrid, Me.UiTabPage2})
         Me.tabStep.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.VisualStudio2005
         '
         'tabJinkenhi
@@ -1624,13 +1624,13 @@ Partial Class frmPlugin
         Me.Label24.TabIndex = 0
         Me.Label24.Text = "準備日数等(Ts)"
         '
-        'tabShowGeid
+        'tabShowGrid
         '
-        Me.tabShowGeid.Controls.Add(Me.UcGroupBox16)
-        Me.tabShowGeid.Location = New System.Drawing.Point(1, 20)
-        Me.tabShowGeid.Name = "tabShowGeid"
-        Me.tabShowGeid.Size = New System.Drawing.Size(540, 568)
-        Me.tabShowGeid.Text = "数量反映"
+        Me.tabShowGrid.Controls.Add(Me.UcGroupBox16)
+        Me.tabShowGrid.Location = New System.Drawing.Point(1, 20)
+        Me.tabShowGrid.Name = "tabShowGrid"
+        Me.tabShowGrid.Size = New System.Drawing.Size(540, 568)
+        Me.tabShowGrid.Text = "数量反映"
         '
         'UcGroupBox16
         '
@@ -2102,7 +2102,7 @@ Partial Class frmPlugin
         CType(Me.UcGroupBox4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcGroupBox4.ResumeLayout(False)
         Me.UcGroupBox4.PerformLayout()
-        Me.tabShowGeid.ResumeLayout(False)
+        Me.tabShowGrid.ResumeLayout(False)
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcGroupBox16.ResumeLayout(False)
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2154,7 +2154,7 @@ Partial Class frmPlugin
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents tabShowGeid As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents tabShowGrid As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents UcGroupBox16 As DaikaHyoCalcPlugin.ucGroupBox
     Friend WithEvents grdSekoLineItem As DaikaHyoCalcPlugin.ucGridEx
     Friend WithEvents UiTabPage2 As Janus.Windows.UI.Tab.UITabPage

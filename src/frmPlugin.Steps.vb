@@ -106,9 +106,9 @@ Partial Public Class frmPlugin
             Case tabUntentanka.Name
                 tabStep.SelectedTab = tabCalc
             Case tabCalc.Name
-                tabStep.SelectedTab = tabShowGeid
+                tabStep.SelectedTab = tabShowGrid
             ' The last step has no successor. btnNext is disabled there.
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
         End Select
     End Sub
 
@@ -146,7 +146,7 @@ Partial Public Class frmPlugin
                 btnOK.Enabled = False
                 btnBack.Enabled = True
                 btnNext.Enabled = True
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
                 lblStep5.ForeColor = SystemColors.ControlText
                 btnOK.Enabled = True
                 btnBack.Enabled = True

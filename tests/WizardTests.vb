@@ -41,7 +41,7 @@ Public Class WizardTests
     Public Sub Next_and_Back_walk_the_five_steps()
         Dim WkForm As frmPlugin = Open()
         Dim WkLabels As Label() = {WkForm.lblStep1, WkForm.lblStep2, WkForm.lblStep3, WkForm.lblStep4, WkForm.lblStep5}
-        Dim WkPages As Control() = {WkForm.tabJinkenhi, WkForm.tabZairyohi, WkForm.tabUntentanka, WkForm.tabCalc, WkForm.tabShowGeid}
+        Dim WkPages As Control() = {WkForm.tabJinkenhi, WkForm.tabZairyohi, WkForm.tabUntentanka, WkForm.tabCalc, WkForm.tabShowGrid}
         Dim AssertStep =
             Sub(ByVal current As Integer)
                 Assert.Same(WkPages(current), WkForm.tabStep.SelectedTab)
