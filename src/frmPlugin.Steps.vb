@@ -182,7 +182,7 @@ Partial Public Class frmPlugin
             UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, 0)
         Else
             WkSuryo = numTd.Value * 1
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, WkSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, WkSuryo * SekisanSuryo / StdSuryo)
         End If
     End Sub
 
@@ -195,7 +195,7 @@ Partial Public Class frmPlugin
             ' This is the only labour item at two per day. For example, Td 3 and SekisanSuryo 10
             ' give 60.
             WkSuryo = numTd.Value * 2
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTobikou.Text, WkSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTobikou.Text, WkSuryo * SekisanSuryo / StdSuryo)
         End If
     End Sub
 
@@ -206,7 +206,7 @@ Partial Public Class frmPlugin
             UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, 0)
         Else
             WkSuryo = numTd.Value * 1
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, WkSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, WkSuryo * SekisanSuryo / StdSuryo)
         End If
     End Sub
 
@@ -217,7 +217,7 @@ Partial Public Class frmPlugin
             UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, 0)
         Else
             WkSuryo = numTd.Value * 1
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, WkSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, WkSuryo * SekisanSuryo / StdSuryo)
         End If
     End Sub
 
@@ -232,48 +232,48 @@ Partial Public Class frmPlugin
             Case Else
                 q = 20
         End Select
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCoreMaterial.Text, (q) * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCoreMaterial.Text, q * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcMullMaterial()
         ' Quantity is numQ × 10 per unit. For example, Q 0.5 gives 5.
         Dim WkSuryo As Single = numQ.Value * 10
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbMullMaterial.Text, WkSuryo * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbMullMaterial.Text, WkSuryo * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcCrawlerTypeEarthAuger()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerTypeEarthAuger.Text, (numTk.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerTypeEarthAuger.Text, (numTk.Value * SekisanSuryo) / StdSuryo)
     End Sub
 
     Private Sub CalcCrawlerCrane()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numTd.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numTd.Value * SekisanSuryo) / StdSuryo)
     End Sub
 
     Private Sub CalcBackhoe()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbBackhoe.Text, (numTd.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbBackhoe.Text, (numTd.Value * SekisanSuryo) / StdSuryo)
     End Sub
 
     Private Sub CalcFullAutomaticMortarPlant()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFullAutomaticMortarPlant.Text, (numTk.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFullAutomaticMortarPlant.Text, (numTk.Value * SekisanSuryo) / StdSuryo)
     End Sub
 
     Private Sub CalcChurningScrew()
         ' Quantity is numTk × 3 × numN1 per unit. For example, Tk 2 and N1 4 give 24, and
         ' SekisanSuryo 10 makes 240.
         Dim WkSuryo As Single = (numTk.Value * 3) * numN1.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningScrew.Text, WkSuryo * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningScrew.Text, WkSuryo * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcChurningHead()
         ' Unlike the screw and the rod, the head count does not scale with N1 or N2.
         Dim WkSuryo As Single = numTk.Value * 3
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningHead.Text, WkSuryo * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningHead.Text, WkSuryo * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcChurningRod()
         ' Same as the screw, but multiplied by numN2 instead of numN1.
         Dim WkSuryo As Single = (numTk.Value * 3) * numN2.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningRod.Text, WkSuryo * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbChurningRod.Text, WkSuryo * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub btnAddDoshitsu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddDoshitsu.Click
