@@ -103,7 +103,7 @@ Partial Public Class frmPlugin
     End Sub
 
     Private Sub CalcTm()
-        Dim sngResult As Single = CSng(0.0#)
+        Dim sngResult As Single = 0
         Dim intRow As Integer
         For intRow = 0 To Me.grdDoshitsuTm.RowCount - 1
             Select Case Me.grdDoshitsuTm.GetRow(intRow).Cells("Doshitsu").Value
@@ -131,7 +131,7 @@ Partial Public Class frmPlugin
             End Select
         Next
         ' An exact zero total is stored as 0 directly. Any other total is rounded to 2 decimals.
-        If sngResult = CSng(0.0#) Then
+        If sngResult = 0 Then
             numTm.Value = 0
         Else
             Me.numTm.Value = modStdFunction.OrRound(sngResult, 2)
@@ -139,13 +139,13 @@ Partial Public Class frmPlugin
     End Sub
 
     Private Sub CalcL()
-        Dim sngResult As Single = CSng(0.0#)
+        Dim sngResult As Single = 0
         Dim intRow As Integer
         For intRow = 0 To Me.grdDoshitsuTm.RowCount - 1
             ' L is the plain sum of every layer length, rounded to 2 decimals like Tm.
             sngResult += Me.grdDoshitsuTm.GetRow(intRow).Cells("Length").Value
         Next
-        If sngResult = CSng(0.0#) Then
+        If sngResult = 0 Then
             Me.numL.Value = 0
         Else
             Me.numL.Value = modStdFunction.OrRound(sngResult, 2)
