@@ -5,7 +5,7 @@ Public Class frmDoshitsu
     ''' units digit is the N-value band, 1 (below 15) to 4 (45 and up); e.g. 23 = sandy, 600 mm, N
     ''' 30–45.
     ''' </summary>
-    Public Sub edit(ByVal Alpha As Single, ByVal Length As Single)
+    Public Sub edit(ByVal Doshitsu As Single, ByVal Length As Single)
         'ｺﾝﾎﾞﾎﾞｯｸｽのクリア
         Me.cmbDoshitsu.Items.Clear()
 
@@ -27,10 +27,10 @@ Public Class frmDoshitsu
         Me.cmbDoshitsu.Items.Add("粘性土 掘削径600mm：N値 30以上45未満", 43)
         Me.cmbDoshitsu.Items.Add("粘性土 掘削径600mm：N値 45以上", 44)
         Me.cmbDoshitsu.SelectStdItem()
-        If Alpha = vbNullString Then
+        If Doshitsu = vbNullString Then
             Me.cmbDoshitsu.SelectedValue = 11
         Else
-            Me.cmbDoshitsu.SelectedValue = Alpha
+            Me.cmbDoshitsu.SelectedValue = Doshitsu
         End If
 
         Me.numLength.Value = Length
