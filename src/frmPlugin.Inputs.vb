@@ -4,15 +4,6 @@ Imports DaikaHyoCalcPlugin
 Partial Public Class frmPlugin
     Inherits DaikaHyoCalcPlugin.FormEx
 
-    '一覧表データテーブル
-    '施工項目番号(O列)
-
-    'プラグインオブジェクト
-    '一覧表データテーブル
-
-#Region "Windows フォーム デザイナで生成されたコード "
-#End Region
-
     Private Sub grdDoshitsuTm_LoadingRow(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles grdDoshitsuTm.LoadingRow
         ' The tens digit picks the soil type and drilling diameter, and the units digit picks the
         ' N-value band.
